@@ -129,12 +129,6 @@ Partial Public Class FormMain
     Private CutPasteInput As String
 
     ''' <summary>
-    ''' Win32 GetInputState reports whether mouse or keyboard messages are waiting in the calling
-    ''' thread's queue; it only looks at the queue and removes nothing from it.
-    ''' </summary>
-    Private Declare Function GetInputState Lib "user32" () As Long
-
-    ''' <summary>
     ''' The control fields above are declared without New and stay Nothing until InitializeComponent
     ''' creates them, so nothing may use them before this call returns.
     ''' </summary>
