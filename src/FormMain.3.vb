@@ -301,7 +301,7 @@ myError:
                             Case 2
                                 My.Computer.FileSystem.CopyFile(FileBefore, FileAfter, True)
                             Case 3
-                                My.Computer.FileSystem.DeleteFile(FileBefore, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+                                Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(FileBefore, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
                             Case 4
                                 ' calculate exposure time for files
 

@@ -503,7 +503,7 @@ Partial Public Class FormMain
                 ' the Catch, so no cut file is deleted.
                 If CutFiles Then
                     For i = 1 To NumCutFiles
-                        My.Computer.FileSystem.DeleteFile(CopyFiles(i), FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                        FileIO.FileSystem.DeleteFile(CopyFiles(i), FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
                     Next
                 End If
                 LabelStatus.Text = NumCutFiles & " files Cut/Paste"
@@ -557,7 +557,7 @@ Partial Public Class FormMain
         DeleteInput = MsgBox("Delete " & FileName & " to Recycle Bin?", MsgBoxStyle.OkCancel, "Find Files")
         If DeleteInput = vbOK Then
             Try
-                My.Computer.FileSystem.DeleteFile(FileDelete, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                FileIO.FileSystem.DeleteFile(FileDelete, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
                 ' The row is marked rather than removed, so Rows and the row indices stay valid.
                 DataGridView1.CurrentRow.Cells(3).Value = "**DELETED**"
             Catch ex As Exception
