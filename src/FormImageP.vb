@@ -529,8 +529,9 @@ Public Class FormImageP
 
     Private Sub RotateImage()
         If PictureBox1.Visible = True Then
-            ' RotateFlip changes the image object in memory only, not the file on disk. Refresh is
-            ' needed because the picture box is not told of the change.
+            ' A copy of the shown image is turned, in memory only, not the file on disk; turning the
+            ' drawn image itself aborts libgdiplus under Mono.
+            PictureBox1.Image = PictureBox1.Image.Clone()
             PictureBox1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
             PictureBox1.Refresh()
         End If
@@ -538,6 +539,7 @@ Public Class FormImageP
         If PictureBox2.Visible = True Then
             ' In Center or Normal mode after zooming, this rotates the zoomed copy; the next wheel
             ' step rebuilds from imgOriginal, which is unrotated.
+            PictureBox2.Image = PictureBox2.Image.Clone()
             PictureBox2.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
             PictureBox2.Refresh()
         End If

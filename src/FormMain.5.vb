@@ -312,7 +312,7 @@ Partial Public Class FormMain
             b = System.IO.File.ReadAllBytes(ImageName)
             Dim m As New System.IO.MemoryStream(b)
             i = New Bitmap(m)
-            i.Save(BMPfileName, System.Drawing.Imaging.ImageFormat.Bmp)
+            i.Save(Path.GetFullPath(BMPfileName), System.Drawing.Imaging.ImageFormat.Bmp)
             i.Dispose()
             TifBmpCount = TifBmpCount + 1
         Catch ex As Exception
@@ -368,7 +368,7 @@ Partial Public Class FormMain
             End If
             'resize jpg image
             ' Loading the image to be resized.
-            Dim input As Image = Image.FromFile(ImageName)
+            Dim input As Image = Image.FromFile(Path.GetFullPath(ImageName))
             ' Get dimensions of resized image when more than 99 pixels
             If WebJpgMaxHeight.Value > 99 Then
                 JpgHeight = WebJpgMaxHeight.Value
@@ -407,7 +407,7 @@ Partial Public Class FormMain
             ' Quality 75 on the 0-100 JPEG scale.
             Dim myEncoderParameter As New EncoderParameter(myEncoder, 75)
             myEncoderParameters.Param(0) = myEncoderParameter
-            newImg.Save(OutputName, imageCodecInfo, myEncoderParameters)
+            newImg.Save(Path.GetFullPath(OutputName), imageCodecInfo, myEncoderParameters)
             newImg.Dispose()
             ' Disposing input releases the lock Image.FromFile holds on the source file.
             input.Dispose()
