@@ -14,7 +14,7 @@ Partial Public Class FormMain
 
         ' Cell 0 holds the row number padded to five digits ("00042"), and it is compared here as
         ' a number with Rows. So only the last row in the list gets the "*" mark.
-        If RowS = Rows Then
+        If RowS = Me.Rows Then
             NoteMark = "*"
         End If
         ' Cell 5 holds the size in bytes and is divided by 1,000,000, not 1,048,576. So 2,500,000
