@@ -587,16 +587,17 @@ myError:
     End Sub
     ''' <summary>
     ''' "C:\a\b" gives "C:\a"; "C:\a" gives "C:\" with its trailing backslash kept for the root;
-    ''' "C:\" and paths without a backslash come back unchanged.
+    ''' "C:\" and paths without a backslash come back unchanged. The split is on the system's folder
+    ''' separator, so under Mono on Linux "/a/b" gives "/a" and "/a" gives "/".
     ''' </summary>
     Public Function UpOneDir(ByVal folder As String)
         Dim strSplit(), OneUp As String
         Dim i As Integer
         OneUp = ""
-        strSplit = Split(folder, "\")
+        strSplit = Split(folder, Path.DirectorySeparatorChar)
         If UBound(strSplit) > 0 Then
             For i = 0 To UBound(strSplit) - 1
-                OneUp = OneUp & strSplit(i) & "\"
+                OneUp = OneUp & strSplit(i) & Path.DirectorySeparatorChar
             Next
             If UBound(strSplit) > 1 Then
                 OneUp = Mid(OneUp, 1, OneUp.Length - 1)
