@@ -91,8 +91,9 @@ Partial Public Class FormMain
                 args = Mid(args, 2, Len(args) - 2)
             End If
             ' The argument is treated as a file path, and the folder that contains it becomes
-            ' InputFolder.
+            ' InputFolder, shown in the input folder box.
             InputFolder = System.IO.Path.GetDirectoryName(args)
+            TextBoxFiles.Text = InputFolder
         End If
         OutputFolder = My.Settings.OutputFolder
         ToolStripCopyFolder.Text = OutputFolder

@@ -21,6 +21,8 @@ Public Class StartExitTests
         mainForm.Show()
 
         Assert.That(Main().Text, Does.EndWith("v2.12"))
+        ' The runner starts this process with arguments, which the program takes as its file argument.
+        Assert.That(Main().TextBoxFiles.Text, [Is].EqualTo(Path.GetDirectoryName(Command())))
         Assert.That(Main().ToolStripCopyFolder.Text, [Is].EqualTo(copyTo))
         Assert.That(Main().ToolStripButtonCopyTo.Enabled, [Is].True)
         Assert.That(Main().TextBoxFileFilter.Text, [Is].EqualTo("*.jpg"))
@@ -42,9 +44,9 @@ Public Class StartExitTests
         Main().ToolStripButtonExit.PerformClick()
 
         Assert.That(Application.OpenForms.Count, [Is].EqualTo(0))
+        Assert.That(Settings().InputFolder, [Is].EqualTo(input))
         CloseAll()
         Main().Show()
-        Assert.That(Main().TextBoxFiles.Text, [Is].EqualTo(input))
         Assert.That(Main().TextBoxFileFilter.Text, [Is].EqualTo("*.fit"))
         Assert.That(Main().CheckBoxDateFilter.Checked, [Is].True)
         Assert.That(Main().Width, [Is].EqualTo(1000))
