@@ -80,6 +80,24 @@ Public Class FindTests
     End Sub
 
     <Test>
+    Public Sub StopEndsALongSearch()
+        Dim dir = NewFolder()
+        For i = 1 To 400
+            MakeFile(dir, "f" & i & "/a.txt")
+        Next
+        Dim timer As New Windows.Forms.Timer With {.Interval = 1}
+        AddHandler timer.Tick, Sub()
+                                   If Names().Count < 20 Then Exit Sub
+                                   timer.Stop()
+                                   Raise(Main().ButtonStop, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                               End Sub
+        timer.Start()
+        Find(dir)
+        timer.Stop()
+        Assert.That(Names().Count, [Is].InRange(20, 399))
+    End Sub
+
+    <Test>
     Public Sub DateAndSizeBoundsAreInclusive()
         Dim dir = NewFolder()
         Main().BegDate = #2024-01-01 10:00:00#
