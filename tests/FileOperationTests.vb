@@ -2,13 +2,6 @@
 Public Class FileOperationTests
     Inherits FormsTest
 
-    Private Function ListThree() As String
-        Dim dir = NewFolder()
-        MakeFile(dir, "a.txt") : MakeFile(dir, "b.txt") : MakeFile(dir, "c.txt")
-        Find(dir)
-        Return dir
-    End Function
-
     <Test>
     Public Sub CopyPutsTheCheckedFilesInTheCopyToFolder()
         Dim dir = ListThree()

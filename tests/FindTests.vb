@@ -204,9 +204,7 @@ Public Class FindTests
 
     <Test>
     Public Sub SelectAllHighlightedUncheckAndCount()
-        Dim dir = NewFolder()
-        MakeFile(dir, "a.txt") : MakeFile(dir, "b.txt") : MakeFile(dir, "c.txt")
-        Find(dir)
+        ListThree()
 
         Main().ToolStripButtonSelAll.PerformClick()
         Main().ButtonTest.PerformClick()

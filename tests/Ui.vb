@@ -49,6 +49,14 @@ Module Ui
         Return file
     End Function
 
+    ''' <summary>Lists a new folder holding a.txt, b.txt and c.txt.</summary>
+    Function ListThree() As String
+        Dim dir = NewFolder()
+        MakeFile(dir, "a.txt") : MakeFile(dir, "b.txt") : MakeFile(dir, "c.txt")
+        Find(dir)
+        Return dir
+    End Function
+
     Function MakeImage(folder As String, name As String, width As Integer, height As Integer) As String
         Dim file = Path.Combine(folder, name)
         Dim format = Imaging.ImageFormat.Jpeg
