@@ -57,11 +57,11 @@ Public Class FormExifImgXformat
                 ComboBoxDate.Items.Clear()
 
                 For i = 0 To UBound(Note_Formats)
-                    ' Only text before the second colon is kept as the value. Preset lines need no
-                    ' space after the colon, or the item gets a leading space and Set writes it
-                    ' with two.
-                    Note_Format = Split(Note_Formats(i), ":")
-                    Select Case Note_Format(0)
+                    ' Only the first colon splits the line, so the value keeps any colons of its
+                    ' own. A line with no colon matches no key. Preset lines need no space after
+                    ' the colon, or the item gets a leading space and Set writes it with two.
+                    Note_Format = Split(Note_Formats(i), ":", 2)
+                    Select Case If(UBound(Note_Format) > 0, Note_Format(0), "")
                         Case "Telescope"
                             ComboBoxTelescope.Items.Add(Note_Format(1))
                         Case "Guide Scope"
@@ -87,8 +87,7 @@ Public Class FormExifImgXformat
                 ComboBoxDate.Items.Add(Format(Date.Today, "dd-MMM-yyyy"))
             End If
         Catch folder_error
-            ' Any exception, including a line that equals a key but has no colon, stops the loop
-            ' with the lists partly filled.
+            ' Any exception stops the loop with the lists partly filled.
             FormMain.LabelStatus.Text = folder_error.Message
         End Try
     End Sub
@@ -197,22 +196,21 @@ Public Class FormExifImgXformat
         CheckBoxTelescope.Checked = False : CheckBoxGuideScope.Checked = False : CheckBoxMount.Checked = False
         CheckBoxLens.Checked = False : CheckBoxCamera.Checked = False : CheckBoxFilter.Checked = False : CheckBoxExposure.Checked = False
         CheckBoxProcessing.Checked = False : CheckBoxLocation.Checked = False : CheckBoxDate.Checked = False
-        ' Set ends every line with vbCrLf, so the last element is empty and lands in Case Else as
-        ' a blank comment line.
+        ' Set ends every line with vbCrLf, so the empty element after the last line is dropped.
         note_expl = Split(FormExifImgX.TextBox1.Text, vbCrLf)
+        If note_expl(UBound(note_expl)) = "" Then ReDim Preserve note_expl(UBound(note_expl) - 1)
 
         For i = 0 To UBound(note_expl)
             Dim note_int() As String
-            ' A comment line that contains a colon keeps only the part before it, so "Seeing:
-            ' good" returns as "Seeing".
-            note_int = Split(note_expl(i), ":")
+            ' Only the first colon splits the line, so a value such as a time keeps its own
+            ' colons. A line with no colon is a comment line.
+            note_int = Split(note_expl(i), ":", 2)
             Found = False
-            Select Case note_int(0)
+            Select Case If(UBound(note_int) > 0, note_int(0), "")
                 Case Is = "Telescope"
                     ' Mid drops the one space that the ": " label ending leaves after the colon,
-                    ' so " 8in" (length 4) becomes "8in". A key line with no colon has no
-                    ' note_int(1) and raises an exception here.
-                    teles = Mid(note_int(1), 2, note_int(1).Length - 1)
+                    ' so " 8in" becomes "8in", and an empty value stays empty.
+                    teles = Mid(note_int(1), 2)
                     For k = 0 To ComboBoxTelescope.Items.Count - 1
                         ' The loop does not exit on a match, so with duplicate items the last one
                         ' is selected.
@@ -230,7 +228,7 @@ Public Class FormExifImgXformat
                     CheckBoxTelescope.Checked = True
 
                 Case Is = "Guide Scope"
-                    guide = Mid(note_int(1), 2, note_int(1).Length - 1)
+                    guide = Mid(note_int(1), 2)
                     For k = 0 To ComboBoxGuideScope.Items.Count - 1
                         If ComboBoxGuideScope.Items.Item(k) = guide Then
                             ComboBoxGuideScope.SelectedIndex = k
@@ -243,7 +241,7 @@ Public Class FormExifImgXformat
                     End If
                     CheckBoxGuideScope.Checked = True
                 Case Is = "Mount"
-                    mount = Mid(note_int(1), 2, note_int(1).Length - 1)
+                    mount = Mid(note_int(1), 2)
                     For k = 0 To ComboBoxMount.Items.Count - 1
                         If ComboBoxMount.Items.Item(k) = mount Then
                             ComboBoxMount.SelectedIndex = k
@@ -256,7 +254,7 @@ Public Class FormExifImgXformat
                     End If
                     CheckBoxMount.Checked = True
                 Case Is = "Camera"
-                    camera = Mid(note_int(1), 2, note_int(1).Length - 1)
+                    camera = Mid(note_int(1), 2)
                     For k = 0 To ComboBoxCamera.Items.Count - 1
                         If ComboBoxCamera.Items.Item(k) = camera Then
                             ComboBoxCamera.SelectedIndex = k
@@ -269,7 +267,7 @@ Public Class FormExifImgXformat
                     End If
                     CheckBoxCamera.Checked = True
                 Case Is = "Filter"
-                    filter = Mid(note_int(1), 2, note_int(1).Length - 1)
+                    filter = Mid(note_int(1), 2)
                     For k = 0 To ComboBoxFilter.Items.Count - 1
                         If ComboBoxFilter.Items.Item(k) = filter Then
                             ComboBoxFilter.SelectedIndex = k
@@ -282,7 +280,7 @@ Public Class FormExifImgXformat
                     End If
                     CheckBoxFilter.Checked = True
                 Case Is = "Lens"
-                    lens = Mid(note_int(1), 2, note_int(1).Length - 1)
+                    lens = Mid(note_int(1), 2)
                     For k = 0 To ComboBoxLens.Items.Count - 1
                         If ComboBoxLens.Items.Item(k) = lens Then
                             ComboBoxLens.SelectedIndex = k
@@ -295,7 +293,7 @@ Public Class FormExifImgXformat
                     End If
                     CheckBoxLens.Checked = True
                 Case Is = "Exposure"
-                    expo = Mid(note_int(1), 2, note_int(1).Length - 1)
+                    expo = Mid(note_int(1), 2)
                     For k = 0 To ComboBoxExposure.Items.Count - 1
                         If ComboBoxExposure.Items.Item(k) = expo Then
                             ComboBoxExposure.SelectedIndex = k
@@ -308,7 +306,7 @@ Public Class FormExifImgXformat
                     End If
                     CheckBoxExposure.Checked = True
                 Case Is = "Processing"
-                    proc = Mid(note_int(1), 2, note_int(1).Length - 1)
+                    proc = Mid(note_int(1), 2)
                     For k = 0 To ComboBoxProcessing.Items.Count - 1
                         If ComboBoxProcessing.Items.Item(k) = proc Then
                             ComboBoxProcessing.SelectedIndex = k
@@ -321,7 +319,7 @@ Public Class FormExifImgXformat
                     End If
                     CheckBoxProcessing.Checked = True
                 Case Is = "Location"
-                    loc = Mid(note_int(1), 2, note_int(1).Length - 1)
+                    loc = Mid(note_int(1), 2)
                     For k = 0 To ComboBoxLocation.Items.Count - 1
                         If ComboBoxLocation.Items.Item(k) = loc Then
                             ComboBoxLocation.SelectedIndex = k
@@ -334,7 +332,7 @@ Public Class FormExifImgXformat
                     End If
                     CheckBoxLocation.Checked = True
                 Case Is = "Date"
-                    ndate = Mid(note_int(1), 2, note_int(1).Length - 1)
+                    ndate = Mid(note_int(1), 2)
                     For k = 0 To ComboBoxDate.Items.Count - 1
                         If ComboBoxDate.Items.Item(k) = ndate Then
                             ComboBoxDate.SelectedIndex = k
@@ -347,8 +345,10 @@ Public Class FormExifImgXformat
                     End If
                     CheckBoxDate.Checked = True
                 Case Else
-                    ' Unknown lines append to the comments in their original order.
-                    TextBoxComments.SelectedText = note_int(0) & vbCrLf
+                    ' Unknown lines append whole to the comments in their original order, with a
+                    ' line break only between them, since Set ends the comment with one.
+                    If CheckBoxComment.Checked Then TextBoxComments.SelectedText = vbCrLf
+                    TextBoxComments.SelectedText = note_expl(i)
                     CheckBoxComment.Checked = True
             End Select
         Next i

@@ -18,8 +18,9 @@ Partial Public Class FormMain
             NoteMark = "*"
         End If
         ' Cell 5 holds the size in bytes and is divided by 1,000,000, not 1,048,576. So 2,500,000
-        ' bytes shows as "2.5MB".
-        sizeM = Format(DataGridView1.CurrentRow.Cells(5).Value / 1000000, "0.0MB")
+        ' bytes shows as "2.5MB". Rows of the notes clean search hold "FOUND" or nothing there,
+        ' and show no size.
+        If IsNumeric(DataGridView1.CurrentRow.Cells(5).Value) Then sizeM = Format(DataGridView1.CurrentRow.Cells(5).Value / 1000000, "0.0MB")
         imagepath = DataGridView1.CurrentRow.Cells(2).Value
         imageNameCell = DataGridView1.CurrentRow.Cells(4).Value
 
@@ -39,8 +40,8 @@ Partial Public Class FormMain
             End If
 
             ' The file is read into memory first so the Bitmaps below do not keep the image file
-            ' locked. The stream stays open because a Bitmap made from a stream needs that stream
-            ' for as long as the Bitmap lives.
+            ' locked. Each Bitmap gets its own stream, which stays open because a Bitmap made
+            ' from a stream needs that stream for as long as the Bitmap lives.
             Dim bytes() As Byte = File.ReadAllBytes(ImageName)
             Dim ms As New MemoryStream(bytes)
             Try
@@ -51,7 +52,7 @@ Partial Public Class FormMain
             Catch ex As Exception
             End Try
             FormImageP.PictureBox1.Image = New Bitmap(ms)
-            FormImageP.PictureBox2.Image = New Bitmap(ms)
+            FormImageP.PictureBox2.Image = New Bitmap(New MemoryStream(bytes))
 
             ' imgOriginal points at the same Bitmap as PictureBox2, not a copy. Disposing
             ' PictureBox2's image on the next view also disposes imgOriginal.
@@ -69,9 +70,8 @@ Partial Public Class FormMain
 
             'notes file = image filename with its extension replaced by "enf"
             NotesName = NotesFolder & "\" & DataGridView1.CurrentRow.Cells(3).Value
-            ' Only the last three characters are replaced, so photo.jpg gives photo.enf. This rule
-            ' assumes a three-letter extension.
-            NotesName = Mid(NotesName, 1, NotesName.Length - 3) & "enf"
+            ' photo.jpg and photo.jpeg both give photo.enf.
+            NotesName = Path.ChangeExtension(NotesName, "enf")
 
             If File.Exists(NotesName) Then
                 If FormImageP.CheckBoxShowNotes.Checked Then
@@ -85,7 +85,7 @@ Partial Public Class FormMain
 
             If ToolStripButtonExif_ImgX.Checked Or FormImageP.CheckBoxShowNotes.Checked Then
                 NotesName = NotesFolder & "\" & DataGridView1.CurrentRow.Cells(3).Value
-                NotesName = Mid(NotesName, 1, NotesName.Length - 3) & "enf"
+                NotesName = Path.ChangeExtension(NotesName, "enf")
 
                 GetExifImgXnotes()
             End If
@@ -128,7 +128,7 @@ Partial Public Class FormMain
     Sub GetExifImgXnotes()
         Try
             NotesName = NotesFolder & "\" & DataGridView1.CurrentRow.Cells(3).Value
-            NotesName = Mid(NotesName, 1, NotesName.Length - 3) & "enf"
+            NotesName = Path.ChangeExtension(NotesName, "enf")
 
             NoteString = ""
             If File.Exists(NotesName) Then

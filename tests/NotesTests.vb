@@ -52,11 +52,19 @@ Public Class NotesTests
         Assert.That(FindFiles.My.MyProject.Forms.FormNotesText.Visible, [Is].True)
         Assert.That(FindFiles.My.MyProject.Forms.FormNotesText.TextBoxNotes.Text, [Is].EqualTo("Edited" & vbCrLf & "note"))
         Assert.That(NoteWindow().Visible, [Is].False)
+
+        MakeImage(Main().InputFolder, "c.jpeg", 20, 10)
+        IO.File.WriteAllText(Path.Combine(notes, "c.enf"), "Cluster")
+        Find(Main().InputFolder)
+        Pick("c.jpeg")
+        Main().ViewImageWindowButton.PerformClick()
+        Assert.That(FindFiles.My.MyProject.Forms.FormImageP.PictureBoxExif_ImgX.Visible, [Is].True)
+        Assert.That(FindFiles.My.MyProject.Forms.FormNotesText.TextBoxNotes.Text, [Is].EqualTo("Cluster"))
     End Sub
 
     <Test>
     Public Sub NoteFormatListsPresetsSetsSavesAndEditsThem()
-        Dim notes = ListWithNotes("Note_Formats.txt", IO.File.ReadAllText(Path.Combine(TestContext.CurrentContext.TestDirectory, "../../../../src/Note_Formats.txt")) & "Telescope:8in" & vbLf)
+        Dim notes = ListWithNotes("Note_Formats.txt", IO.File.ReadAllText(Path.Combine(TestContext.CurrentContext.TestDirectory, "../../../../src/Note_Formats.txt")) & "Telescope" & vbLf & "Telescope:8in" & vbLf)
         Pick("a.jpg")
         Main().ToolStripMenuItemViewExif_ImgXnotes.PerformClick()
         NoteWindow().ButtonFormat.PerformClick()
@@ -88,15 +96,21 @@ Public Class NotesTests
                       "Lens:L" & vbLf & "Exposure:secs." & vbLf & "Camera:C" & vbLf & "Processing:P" & vbLf & "Location:Home")
         Main().ToolStripMenuItemViewExif_ImgXnotes.PerformClick()
         NoteWindow().ButtonFormat.PerformClick()
-        NoteWindow().TextBox1.Text = "Clear sky" & vbCrLf & "Telescope: 12in" & vbCrLf & "Filter: Ha"
+        Dim note = "Clear sky" & vbCrLf & "Seeing: good" & vbCrLf & "Mount" & vbCrLf & "Telescope: 12in" & vbCrLf &
+                   "Guide Scope:" & vbCrLf & "Filter: Ha" & vbCrLf & "Location: 51:30N" & vbCrLf
+        NoteWindow().TextBox1.Text = note
         FormatWindow().ButtonFill.PerformClick()
 
         Assert.That(FormatWindow().CheckBoxTelescope.Checked And FormatWindow().CheckBoxFilter.Checked And FormatWindow().CheckBoxComment.Checked, [Is].True)
         Assert.That(FormatWindow().CheckBoxMount.Checked Or FormatWindow().CheckBoxDate.Checked, [Is].False)
         Assert.That(FormatWindow().ComboBoxTelescope.Text, [Is].EqualTo("12in"))
         Assert.That(FormatWindow().ComboBoxFilter.SelectedIndex, [Is].EqualTo(0))
-        FormatWindow().ButtonSet.PerformClick()
-        Assert.That(NoteWindow().TextBox1.Text, [Is].EqualTo("Clear sky" & vbCrLf & vbCrLf & "Telescope: 12in" & vbCrLf & "Filter: Ha" & vbCrLf))
+        Assert.That(FormatWindow().ComboBoxLocation.Text, [Is].EqualTo("51:30N"))
+        For cycle = 1 To 2
+            FormatWindow().ButtonSet.PerformClick()
+            Assert.That(NoteWindow().TextBox1.Text, [Is].EqualTo(note.Replace("Scope:", "Scope: ")), "Set after Fill " & cycle)
+            FormatWindow().ButtonFill.PerformClick()
+        Next
     End Sub
 
     <Test>
@@ -139,5 +153,8 @@ Public Class NotesTests
         Assert.That(Names(), [Is].EquivalentTo({"a.enf", "b.enf"}))
         Assert.That(Cell(Row("a.enf"), 4), [Is].EqualTo(Path.Combine(Main().InputFolder, "a.jpg")))
         Assert.That(Cell(0, 5), [Is].EqualTo("FOUND"))
+        Pick("a.enf")
+        Main().ViewImageWindowButton.PerformClick()
+        Assert.That(FindFiles.My.MyProject.Forms.FormImageP.LabelData.Text, Does.Contain(" - a.jpg -  - "))
     End Sub
 End Class
