@@ -14,6 +14,8 @@ Public Class FormHist
         strInputFolder = CStr(Me.ListBoxHist.SelectedItem)
         Dim i As Integer = Me.ListBoxHist.SelectedIndex
         Dim j As Integer = FormMain.FolderInMaxI
+        ' A double-click with no entry selected, as on an empty list, leaves everything as it is.
+        If i = -1 Then Exit Sub
 
         FormMain.InputFolder = strInputFolder
         FormMain.FolderInPos = i
@@ -26,6 +28,7 @@ Public Class FormHist
             End If
         Else
             FormMain.ButtonInBack.Enabled = True
+            If j > i Then FormMain.ButtonInFwd.Enabled = True
         End If
         ' The last entry has nothing ahead, so forward is off; with one entry, index zero is both
         ' first and last.

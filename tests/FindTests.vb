@@ -165,6 +165,7 @@ Public Class FindTests
         history.ListBoxHist.SelectedIndex = history.ListBoxHist.Items.IndexOf(root)
         Raise(history.ListBoxHist, "OnDoubleClick", EventArgs.Empty)
         Assert.That(Main().InputFolder, [Is].EqualTo(root))
+        Assert.That(Main().ButtonInFwd.Enabled, [Is].True)
 
         SetCopyTo(other)
         Main().ToolStripMenuItem1.PerformClick()
