@@ -219,6 +219,8 @@ Public Class FormImageP
                 If PictureBox2.Visible = True AndAlso (PictureBox2.SizeMode = PictureBoxSizeMode.CenterImage Or _
                     PictureBox2.SizeMode = PictureBoxSizeMode.Normal) Then
 
+                    ' The zoomed image shown before is freed; imgOriginal is kept.
+                    If PictureBox2.Image IsNot imgOriginal AndAlso PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
                     PictureBox2.Image = Nothing
                     ' Always scale from imgOriginal rather than the current image, so repeated
                     ' steps do not compound resampling loss. imgOriginal must be set before wheel
@@ -243,13 +245,15 @@ Public Class FormImageP
         wid = img.Width * scale
         hgt = img.Height * scale
 
-        'Resize the bitmap. 
-        bmp = New Bitmap(img, wid, hgt)
+        'Bitmap at the new size; the Graphics below draws the image into it.
+        bmp = New Bitmap(wid, hgt)
 
         'Make a Graphics object to do the drawing. 
         Dim gr_dest As Graphics = Graphics.FromImage(bmp)
 
         gr_dest.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
+        gr_dest.DrawImage(img, 0, 0, wid, hgt)
+        gr_dest.Dispose()
 
         Return bmp
 
@@ -439,6 +443,7 @@ Public Class FormImageP
             Catch ex As Exception
                 'Error msg here
                 FormMain.LabelStatus.Text = ex.Message
+                Exit Sub
             End Try
 
             FormMain.LabelStatus.Text = (FormMain.DataGridView1.Rows(iRow).Cells(3).Value) & " --> " & FormMain.OutputFolder
@@ -466,6 +471,7 @@ Public Class FormImageP
             Catch ex As Exception
                 'Error msg here
                 FormMain.LabelStatus.Text = ex.Message
+                Exit Sub
             End Try
 
             'Update datagridview status text so if moving files to another folder the user knows which files have is moved

@@ -103,6 +103,10 @@ Public Class ImageWindowTests
         Pick("b.jpg")
         Press(Viewer().ButtonKey, Keys.M)
         Assert.That(IO.File.Exists(Path.Combine(copyTo, "b.jpg")) And Not IO.File.Exists(Path.Combine(dir, "b.jpg")), [Is].True)
+        For Each key In {Keys.M, Keys.C}
+            Press(Viewer().ButtonKey, key)
+            Assert.That(Main().LabelStatus.Text, Does.Not.Contain("-->"), "b.jpg is gone, so the status shows the error")
+        Next
         Pick("c.jpg")
         AnswerNextBox(DialogResult.OK)
         Press(Viewer().ButtonKey, Keys.Delete)
