@@ -317,9 +317,6 @@ Partial Public Class FormMain
                         datemod = System.IO.File.GetLastWriteTime(dir.FullName) 'date file last modified
                         Dim f1 As New FileInfo(dir.FullName) 'get file length
                         filelength = f1.Length
-                        ' The total is added before the date and size filters run, so it covers
-                        ' every file GetFiles returned, not only those that pass.
-                        TotalSize = TotalSize + filelength
                         ' This uses a 12-hour clock with AM/PM. The date filter builds its own
                         ' 24-hour strings.
                         filename = datemod.ToString("yyyy-MM-dd hh:mm:ss tt")
@@ -347,6 +344,8 @@ Partial Public Class FormMain
                             If filelength >= SizeMin And filelength <= SizeMax Then bCopy = True
                         End If
                         'files found
+                        ' The total counts only the files that pass the filters and are listed.
+                        If bCopy Then TotalSize = TotalSize + filelength
                         Addrow(bCopy)
                     Next
                 End If

@@ -70,7 +70,6 @@ Partial Public Class FormMain
                                 ModDateTime = File.GetLastWriteTime(sfile)
                                 FileInfo1 = New FileInfo(sfile)
                                 FileSize = FileInfo1.Length
-                                TotalSize = TotalSize + FileSize
                                 ' The shown time is 12-hour with AM/PM; the date filter below
                                 ' compares its own 24-hour form.
                                 ModDateTimeString = ModDateTime.ToString("yyyy-MM-dd hh:mm:ss tt")
@@ -101,7 +100,8 @@ Partial Public Class FormMain
                                     If FileSize >= SizeMin And FileSize <= SizeMax Then DoAdd = True
                                 End If
                                 ' Addrow receives every file, but only adds rows whose DoAdd is
-                                ' True.
+                                ' True, and only those count in the total.
+                                If DoAdd Then TotalSize = TotalSize + FileSize
                                 Addrow(DoAdd)
                             Next
                         End If
@@ -141,7 +141,7 @@ Partial Public Class FormMain
     Function AccessDenied(ByVal Sdir As String)
         Dim Files As String()
 
-        If InStr(Sdir, "$RECYCLE.BIN") Or InStr(Sdir, "System Volume Information") <> 0 Then
+        If InStr(UCase(Sdir), "$RECYCLE.BIN") Or InStr(Sdir, "System Volume Information") <> 0 Then
             Return True
         End If
 

@@ -302,18 +302,17 @@ Partial Public Class FormMain
         'Redone with basic io to get rid of memory in use error
         Dim BMPfileName As String = ""
         Try
-            ' Replaces the last three characters, so it assumes a three-letter extension:
-            ' "C:\p\a.tif" gives "C:\p\a.bmp", while "C:\p\a.tiff" gives "C:\p\a.tbmp".
-            BMPfileName = Mid(ImageName, 1, ImageName.Length - 3) & "bmp"
-            Dim i As Bitmap, b As Byte()
+            ' Replaces the extension: "C:\p\a.tif" and "C:\p\a.tiff" both give "C:\p\a.bmp".
+            BMPfileName = Path.ChangeExtension(ImageName, "bmp")
+            Dim b As Byte()
             ' Decoding from an in-memory copy keeps the source file free of the lock Bitmap holds
             ' on a file it was opened from. The MemoryStream has to stay alive until Save, because
             ' GDI+ may still read from it.
             b = System.IO.File.ReadAllBytes(ImageName)
             Dim m As New System.IO.MemoryStream(b)
-            i = New Bitmap(m)
-            i.Save(Path.GetFullPath(BMPfileName), System.Drawing.Imaging.ImageFormat.Bmp)
-            i.Dispose()
+            Using i As New Bitmap(m)
+                i.Save(Path.GetFullPath(BMPfileName), System.Drawing.Imaging.ImageFormat.Bmp)
+            End Using
             TifBmpCount = TifBmpCount + 1
         Catch ex As Exception
             LabelStatus.Text = ex.Message
@@ -337,26 +336,28 @@ Partial Public Class FormMain
         Dim JpgHeight As Integer = 0
         Dim JpgScaleFactor As Single = 1
         InputName = DataGridView1.Rows(Row).Cells(3).Value
+        ' Both are disposed in the Catch too, so a failed save leaves no lock on the source file.
+        Dim input As Image = Nothing, newImg As Bitmap = Nothing
         Try
-            ' The name drops the last four characters of the row's file name: prefix "web_" with
+            ' The name drops the extension of the row's file name: prefix "web_" with
             ' "a.tif" gives OutputFolder\web_a.jpg, and with the date option it gives
             ' OutputFolder\web_[FileDate] a.jpg. FileDate must already be set by the caller.
-            OutputName = OutputFolder & "\" & TextBoxWebJpg.Text & Mid(InputName, 1, InputName.Length - 4) & ".jpg"
+            OutputName = OutputFolder & "\" & TextBoxWebJpg.Text & Path.GetFileNameWithoutExtension(InputName) & ".jpg"
             If (CheckBoxAddDate.Checked) Then
                 AddText = "[" & FileDate & "] "
-                OutputName = OutputFolder & "\" & TextBoxWebJpg.Text & AddText & Mid(InputName, 1, InputName.Length - 4) & ".jpg"
+                OutputName = OutputFolder & "\" & TextBoxWebJpg.Text & AddText & Path.GetFileNameWithoutExtension(InputName) & ".jpg"
             End If
             If (CheckBoxAddDateEnd.Checked) Then
                 AddTextEnd = " [" & FileDate & "].jpg"
                 ' This form takes FileAfter as the whole path base instead of OutputFolder, so
                 ' FileAfter must be set before the call. The two date options clear each other,
                 ' and this one wins if both are set.
-                OutputName = Mid(FileAfter, 1, FileAfter.Length - 4) & TextBoxWebJpg.Text & AddTextEnd
+                OutputName = Path.ChangeExtension(FileAfter, Nothing) & TextBoxWebJpg.Text & AddTextEnd
             End If
             If Me.ToolStripButtonExif_ImgX.Checked Then 'Copy .enf file if building exif notes
                 ImageFileNoExt = System.IO.Path.GetFileNameWithoutExtension(OutputName)
                 NotesName = DataGridView1.Rows(Row).Cells(3).Value 'SelectedItem
-                NotesName = Mid(NotesName, 1, NotesName.Length - 4)
+                NotesName = Path.GetFileNameWithoutExtension(NotesName)
                 NotesName = NotesFolder & "\" & NotesName & ".enf"
                 NotesFileAfter = NotesFolder & "\" & ImageFileNoExt & ".enf"
                 ' An existing note under the output name is kept, never overwritten. A missing
@@ -368,7 +369,7 @@ Partial Public Class FormMain
             End If
             'resize jpg image
             ' Loading the image to be resized.
-            Dim input As Image = Image.FromFile(Path.GetFullPath(ImageName))
+            input = Image.FromFile(Path.GetFullPath(ImageName))
             ' Get dimensions of resized image when more than 99 pixels
             If WebJpgMaxHeight.Value > 99 Then
                 JpgHeight = WebJpgMaxHeight.Value
@@ -388,7 +389,7 @@ Partial Public Class FormMain
 
             End If
             ' Resize using graphics object.
-            Dim newImg As Bitmap = New Bitmap(input, JpgWidth, JpgHeight)
+            newImg = New Bitmap(input, JpgWidth, JpgHeight)
 
             'Save resized jpg image and set quality
             ' Get an ImageCodecInfo object that represents the JPEG codec.
@@ -421,6 +422,8 @@ Partial Public Class FormMain
             ListBoxErrors.Items.Add(" as jpg - " & OutputName)
             ListBoxErrors.Items.Add(" " & ex.Message)
             ToolStripButtonShowErrors.Visible = True
+            If newImg IsNot Nothing Then newImg.Dispose()
+            If input IsNot Nothing Then input.Dispose()
         End Try
     End Sub
     Private Shared Function GetEncoderInfo(ByVal format As ImageFormat) As ImageCodecInfo
