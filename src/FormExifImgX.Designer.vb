@@ -28,7 +28,7 @@ Partial Class FormExifImgX
         Me.LabelOnTopActive = New System.Windows.Forms.Label
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.LabelFile = New System.Windows.Forms.Label
-        Me.ButtonNewButtonNew = New System.Windows.Forms.Button
+        Me.ButtonClear = New System.Windows.Forms.Button
         Me.ButtonUpdate = New System.Windows.Forms.Button
         Me.ButtonFormat = New System.Windows.Forms.Button
         Me.ButtonPaste = New System.Windows.Forms.Button
@@ -79,14 +79,14 @@ Partial Class FormExifImgX
         Me.LabelFile.TabIndex = 19
         Me.LabelFile.Text = "Notes filename"
         '
-        'ButtonNewButtonNew
+        'ButtonClear
         '
-        Me.ButtonNewButtonNew.Location = New System.Drawing.Point(5, 4)
-        Me.ButtonNewButtonNew.Name = "ButtonNewButtonNew"
-        Me.ButtonNewButtonNew.Size = New System.Drawing.Size(54, 23)
-        Me.ButtonNewButtonNew.TabIndex = 21
-        Me.ButtonNewButtonNew.Text = "Clear"
-        Me.ButtonNewButtonNew.UseVisualStyleBackColor = True
+        Me.ButtonClear.Location = New System.Drawing.Point(5, 4)
+        Me.ButtonClear.Name = "ButtonClear"
+        Me.ButtonClear.Size = New System.Drawing.Size(54, 23)
+        Me.ButtonClear.TabIndex = 21
+        Me.ButtonClear.Text = "Clear"
+        Me.ButtonClear.UseVisualStyleBackColor = True
         '
         'ButtonUpdate
         '
@@ -155,7 +155,7 @@ Partial Class FormExifImgX
         Me.Controls.Add(Me.ButtonPaste)
         Me.Controls.Add(Me.ButtonFormat)
         Me.Controls.Add(Me.ButtonUpdate)
-        Me.Controls.Add(Me.ButtonNewButtonNew)
+        Me.Controls.Add(Me.ButtonClear)
         Me.Controls.Add(Me.LabelFile)
         Me.Controls.Add(Me.LabelOnTopActive)
         Me.Controls.Add(Me.TextBox1)
@@ -173,7 +173,7 @@ Partial Class FormExifImgX
     Friend WithEvents LabelOnTopActive As System.Windows.Forms.Label
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents LabelFile As System.Windows.Forms.Label
-    Friend WithEvents ButtonNewButtonNew As System.Windows.Forms.Button
+    Friend WithEvents ButtonClear As System.Windows.Forms.Button
     Friend WithEvents ButtonUpdate As System.Windows.Forms.Button
     Friend WithEvents ButtonFormat As System.Windows.Forms.Button
     Friend WithEvents ButtonPaste As System.Windows.Forms.Button

@@ -27,7 +27,7 @@ Public Class FormExifImgX
         End Try
     End Sub
 
-    Private Sub ButtonNewButtonNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonNewButtonNew.Click
+    Private Sub ButtonClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonClear.Click
         TextBox1.Clear()
     End Sub
 

@@ -57,7 +57,7 @@ Partial Class FormMain
         Me.ComboBoxFilter = New System.Windows.Forms.ComboBox
         Me.CheckBoxImageScroll = New System.Windows.Forms.CheckBox
         Me.LabelFilesSize = New System.Windows.Forms.Label
-        Me.ButtonTest = New System.Windows.Forms.Button
+        Me.ButtonCountChecked = New System.Windows.Forms.Button
         Me.Label2 = New System.Windows.Forms.Label
         Me.CheckBoxNoteFilter = New System.Windows.Forms.CheckBox
         Me.ButtonExifImgXNotesClean = New System.Windows.Forms.Button
@@ -538,15 +538,15 @@ Partial Class FormMain
         Me.LabelFilesSize.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.ToolTip1.SetToolTip(Me.LabelFilesSize, "Size of files found")
         '
-        'ButtonTest
+        'ButtonCountChecked
         '
-        Me.ButtonTest.Location = New System.Drawing.Point(12, 74)
-        Me.ButtonTest.Name = "ButtonTest"
-        Me.ButtonTest.Size = New System.Drawing.Size(28, 23)
-        Me.ButtonTest.TabIndex = 154
-        Me.ButtonTest.Text = "C"
-        Me.ToolTip1.SetToolTip(Me.ButtonTest, "Show number of checked files")
-        Me.ButtonTest.UseVisualStyleBackColor = True
+        Me.ButtonCountChecked.Location = New System.Drawing.Point(12, 74)
+        Me.ButtonCountChecked.Name = "ButtonCountChecked"
+        Me.ButtonCountChecked.Size = New System.Drawing.Size(28, 23)
+        Me.ButtonCountChecked.TabIndex = 154
+        Me.ButtonCountChecked.Text = "C"
+        Me.ToolTip1.SetToolTip(Me.ButtonCountChecked, "Show number of checked files")
+        Me.ButtonCountChecked.UseVisualStyleBackColor = True
         '
         'Label2
         '
@@ -1263,7 +1263,7 @@ Partial Class FormMain
         Me.Controls.Add(Me.CheckBoxNoteFilter)
         Me.Controls.Add(Me.TextBoxNotesFilter)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.ButtonTest)
+        Me.Controls.Add(Me.ButtonCountChecked)
         Me.Controls.Add(Me.LabelFilesSize)
         Me.Controls.Add(Me.CheckBoxImageScroll)
         Me.Controls.Add(Me.ButtonStop)

@@ -8,8 +8,7 @@ Partial Public Class FormMain
         Dim Sdir0 As String
         Dim Include As Boolean = False
         Dim sFile As String
-        Dim folder0, folder1 As String
-        Dim SplitFolder1() As String
+        Dim SubFolder, FolderFilter As String
         Dim SplitFile() As String
         Dim ExpoTot As Integer
         Dim gbs As Single
@@ -23,7 +22,7 @@ Partial Public Class FormMain
         Dim ModDateTime As Date
         Dim ModDateTimeString As String
         Dim DoAdd, Include1 As Boolean
-        Dim CreDateS, BegDateS, EndDateS As String
+        Dim ModDateS, BegDateS, EndDateS As String
         Dim FileInfo1 As FileInfo
         Dim FileSize As Long
         Dim RowColorIndexCurrent As Integer
@@ -32,12 +31,12 @@ Partial Public Class FormMain
             RowColorIndexCurrent = RowColorIndex
             ' The folder filter is matched case-insensitively as a substring of the full subfolder
             ' path.
-            folder1 = UCase(TextBoxFolderFilter.Text)
-            SplitFolder1 = Split(TextBoxFileFilter.Text, ";")
+            FolderFilter = UCase(TextBoxFolderFilter.Text)
+            SplitFile = Split(TextBoxFileFilter.Text, ";")
             p = 0
             ' lastp is the last pattern index: every ';'-separated pattern when the file filter is
             ' on, a single pass otherwise, and the note image list when the note filter is on.
-            lastp = UBound(SplitFolder1)
+            lastp = UBound(SplitFile)
             If Not CheckBoxFileFilter.Checked Then
                 lastp = 0
             End If
@@ -46,27 +45,27 @@ Partial Public Class FormMain
             End If
             ' Files are read only from the subfolders of sDir; each subfolder is then searched
             ' recursively below, so Rows and TotalSize keep growing across the recursion.
-            For Each folder0 In Directory.GetDirectories(sDir)
-                Sdir0 = UCase(folder0)
-                Loc = InStr(Sdir0, folder1, CompareMethod.Text)
-                ' With the folder filter off, folder1 is emptied, so the length test lets every
-                ' subfolder through.
+            For Each SubFolder In Directory.GetDirectories(sDir)
+                Sdir0 = UCase(SubFolder)
+                Loc = InStr(Sdir0, FolderFilter, CompareMethod.Text)
+                ' With the folder filter off, FolderFilter is emptied, so the length test lets
+                ' every subfolder through.
                 If (Not CheckBoxFolderFilter.Checked) Then
-                    folder1 = ""
+                    FolderFilter = ""
                 End If
-                If folder1.Length = 0 Or Loc <> 0 Then
+                If FolderFilter.Length = 0 Or Loc <> 0 Then
                     For p = 0 To lastp
                         FilesF = "*.*"
                         ' With the file filter off or empty, "*.*" lists all files in one pass.
                         If TextBoxFileFilter.Text <> "" And CheckBoxFileFilter.Checked = True Then
-                            FilesF = SplitFolder1(p)
+                            FilesF = SplitFile(p)
                         End If
                         ' The note filter overrides the typed patterns.
                         If CheckBoxNoteFilter.Checked Then
                             FilesF = NoteImageFiles(p)
                         End If
-                        If AccessDenied(folder0) = False Then
-                            For Each sfile In Directory.GetFiles(folder0, FilesF)
+                        If AccessDenied(SubFolder) = False Then
+                            For Each sfile In Directory.GetFiles(SubFolder, FilesF)
                                 ModDateTime = File.GetLastWriteTime(sfile)
                                 FileInfo1 = New FileInfo(sfile)
                                 FileSize = FileInfo1.Length
@@ -88,10 +87,10 @@ Partial Public Class FormMain
                                     ' Fixed-width yyyyMMddHHmmss digits sort as text in the same
                                     ' order as time, so string comparison gives an inclusive range
                                     ' check.
-                                    CreDateS = ModDateTime.ToString("yyyyMMddHHmmss")
+                                    ModDateS = ModDateTime.ToString("yyyyMMddHHmmss")
                                     BegDateS = BegDate.ToString("yyyyMMddHHmmss")
                                     EndDateS = EndDate.ToString("yyyyMMddHHmmss")
-                                    If CreDateS >= BegDateS And CreDateS <= EndDateS Then DoAdd = True
+                                    If ModDateS >= BegDateS And ModDateS <= EndDateS Then DoAdd = True
                                 End If
                                 ' The size test runs only for files that passed the date test;
                                 ' both bounds are inclusive.
@@ -109,7 +108,7 @@ Partial Public Class FormMain
                 End If
                 ' Checked before descending, so Stop ends the walk at the current level.
                 If StopFileOp = True Then Exit For
-                ReadFolder(folder0)
+                ReadFolder(SubFolder)
             Next
             LabelFiles.Text = Format(Rows, "###,###,###,##0")
             If TotalSize = 0 Then
@@ -186,14 +185,14 @@ myError:
         Dim doit As String
         Dim SecC As Integer
         Dim DoErr As Boolean
-        Dim FloatExpTime As Integer
+        Dim ExpTimeSecs As Integer
         Dim FileCount As Integer
         Dim CutPaste, PasteFile As String
         Dim CutFileCount As Integer
 
         FileType = ""
         DoErr = False
-        FloatExpTime = 0
+        ExpTimeSecs = 0
         FileCount = 0
         CutFileCount = 0
         LabelExpTime.Text = ""
@@ -213,7 +212,7 @@ myError:
                 End If
             End If
 
-            ButtonTest.PerformClick()  'check selected
+            ButtonCountChecked.PerformClick()  'check selected
             Select Case FileOp
                 Case 1
                     LabelStatus.Text = "Moving files..."
@@ -320,7 +319,7 @@ myError:
                                     pos = InStr(SplitString(SCounter), "sec")
                                     If pos > 0 Then
                                         ExpSecS = SplitString(SCounter).Replace("sec", "")
-                                        FloatExpTime = FloatExpTime + ExpSecS
+                                        ExpTimeSecs = ExpTimeSecs + ExpSecS
                                         FileCount = FileCount + 1
                                     End If
 
@@ -396,10 +395,10 @@ myError:
                     End If
                     If FileOp = 4 Then
                         ' calculate exposure time for files
-                        HourM = Int(FloatExpTime / (60 * 60))
-                        MinM = Int((FloatExpTime - (HourM * 60 * 60)) / 60)
-                        SecC = FloatExpTime - (HourM * 60 * 60) - (MinM * 60)
-                        LabelExpTime.Text = "Exposure time = " & Format(FloatExpTime, "###,##0") & " seconds, h:m:s (" & Format(HourM, "0:") & Format(MinM, "00:") & Format(SecC, "00)") & Format(FileCount, "  0 files")
+                        HourM = Int(ExpTimeSecs / (60 * 60))
+                        MinM = Int((ExpTimeSecs - (HourM * 60 * 60)) / 60)
+                        SecC = ExpTimeSecs - (HourM * 60 * 60) - (MinM * 60)
+                        LabelExpTime.Text = "Exposure time = " & Format(ExpTimeSecs, "###,##0") & " seconds, h:m:s (" & Format(HourM, "0:") & Format(MinM, "00:") & Format(SecC, "00)") & Format(FileCount, "  0 files")
                         LabelExpTime.Visible = True
                         LabelStatus.Text = Selected & FileType
                     End If
@@ -533,11 +532,10 @@ myError:
     End Sub
 
     Private Sub ButtonInUp_Click(sender As Object, e As EventArgs) Handles ButtonInUp.Click
-        Dim Folder1 As String = ""
-        Folder1 = UpOneDir(InputFolder)
+        Dim UpFolder As String = UpOneDir(InputFolder)
         ' An unchanged result means the root was reached, so no duplicate history entry is added.
-        If Folder1 <> InputFolder Then
-            InputFolder = Folder1
+        If UpFolder <> InputFolder Then
+            InputFolder = UpFolder
             TextBoxFiles.Text = InputFolder
             ToolTip1.SetToolTip(TextBoxFiles, TextBoxFiles.Text)
             UpdateInHist()
@@ -667,12 +665,12 @@ myError:
 
     Private Sub ViewImageUsingExifImgXToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViewImageUsingExifImgXToolStripMenuItem.Click
         Dim column As Integer
-        Dim ImageFile1, ImageFile2 As String
+        Dim ImageFile1, ExifImgXProgram As String
         Try
             column = DataGridView1.CurrentCell.ColumnIndex
             ImageFile1 = DataGridView1.CurrentRow.Cells(2).Value & "\" & DataGridView1.CurrentRow.Cells(3).Value
-            ImageFile2 = "C:\Program Files (x86)\Exif_ImgX/Exif_ImgX.exe "
-            Process.Start(ImageFile2, ImageFile1)
+            ExifImgXProgram = "C:\Program Files (x86)\Exif_ImgX/Exif_ImgX.exe "
+            Process.Start(ExifImgXProgram, ImageFile1)
         Catch ex As Exception
             LabelStatus.Text = ex.Message
         End Try

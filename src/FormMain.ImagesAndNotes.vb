@@ -6,7 +6,7 @@ Partial Public Class FormMain
 
     Private Sub ViewImageWindowButton_Click(sender As System.Object, e As EventArgs) Handles ViewImageWindowButton.Click
         Dim ret As Integer
-        Dim imagesize, RowS, imageNameCell, imagepath, sizeM, NoteMark As String
+        Dim imageData, RowS, imageDate, imagepath, sizeM, NoteMark As String
         Dim sizeMP As Single
         NoteMark = ""
         LabelStatus.Text = ""
@@ -22,7 +22,7 @@ Partial Public Class FormMain
         ' and show no size.
         If IsNumeric(DataGridView1.CurrentRow.Cells(5).Value) Then sizeM = Format(DataGridView1.CurrentRow.Cells(5).Value / 1000000, "0.0MB")
         imagepath = DataGridView1.CurrentRow.Cells(2).Value
-        imageNameCell = DataGridView1.CurrentRow.Cells(4).Value
+        imageDate = DataGridView1.CurrentRow.Cells(4).Value
 
         Try
 
@@ -61,8 +61,8 @@ Partial Public Class FormMain
             ' "12.0Mp".
             sizeMP = (FormImageP.PictureBox2.Image.Width * FormImageP.PictureBox2.Image.Height) / 1000000
 
-            imagesize = RowS & NoteMark & " - " & Path.GetFileName(ImageName) & " - " & sizeM & " - " & imageNameCell & " - " & imagepath
-            FormImageP.LabelData.Text = imagesize
+            imageData = RowS & NoteMark & " - " & Path.GetFileName(ImageName) & " - " & sizeM & " - " & imageDate & " - " & imagepath
+            FormImageP.LabelData.Text = imageData
             FormImageP.LabelSize.Text = FormImageP.PictureBox2.Image.Width & " x " & FormImageP.PictureBox2.Image.Height & Format(sizeMP, " 0.0Mp")
 
 

@@ -234,7 +234,7 @@ Partial Public Class FormMain
         End If
     End Sub
 
-    Private Sub ButtonTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTest.Click
+    Private Sub ButtonCountChecked_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCountChecked.Click
         'Count checked files
         Dim i As Integer
         FileMax = 0
@@ -310,8 +310,8 @@ Partial Public Class FormMain
             ' GDI+ may still read from it.
             b = System.IO.File.ReadAllBytes(ImageName)
             Dim m As New System.IO.MemoryStream(b)
-            Using i As New Bitmap(m)
-                i.Save(Path.GetFullPath(BMPfileName), System.Drawing.Imaging.ImageFormat.Bmp)
+            Using bmp As New Bitmap(m)
+                bmp.Save(Path.GetFullPath(BMPfileName), System.Drawing.Imaging.ImageFormat.Bmp)
             End Using
             TifBmpCount = TifBmpCount + 1
         Catch ex As Exception

@@ -251,8 +251,8 @@ Partial Public Class FormMain
         My.Settings.Save()
     End Sub
     Sub ReadCurrentFolder()
-        Dim dirs As DirectoryInfo
-        Dim dir As FileInfo
+        Dim di As DirectoryInfo
+        Dim fi As FileInfo
         Dim name As String
         ProgressBar1.Visible = False
         LabelProgP.Visible = False
@@ -266,9 +266,9 @@ Partial Public Class FormMain
         Dim splitfile() As String = Split(TextBoxFileFilter.Text, ";")
         Dim DoFileFilter As Integer
         Dim j, LastDo As Integer
-        Dim UCINPUT, filename As String
+        Dim UCINPUT, dateString As String
         Dim datemod As Date
-        Dim fullLength, dateInc, gbLength As Single
+        Dim mbLength, kbLength, gbLength As Single
         Dim filelength As Long
         Dim bCopy As Boolean
 
@@ -294,7 +294,7 @@ Partial Public Class FormMain
         ' Lets "Searching..." and the stop button paint before the blocking loop starts.
         Application.DoEvents()
         Try
-            dirs = New DirectoryInfo(InputFolder)
+            di = New DirectoryInfo(InputFolder)
 
             For DoFileFilter = 0 To LastDo
                 If CheckBoxFolderFilter.Checked = False Then strfFilter = ""
@@ -310,20 +310,20 @@ Partial Public Class FormMain
                     ' pattern.
                     If CheckBoxNoteFilter.Checked Then name = NoteImageFiles(DoFileFilter)
                     ' GetFiles here reads only the top folder itself.
-                    For Each dir In dirs.GetFiles(name)
+                    For Each fi In di.GetFiles(name)
                         ' Exit For leaves only this pattern's loop. Later patterns stop at their
                         ' first file because the flag stays set.
                         If StopFileOp Then Exit For
-                        datemod = System.IO.File.GetLastWriteTime(dir.FullName) 'date file last modified
-                        Dim f1 As New FileInfo(dir.FullName) 'get file length
+                        datemod = System.IO.File.GetLastWriteTime(fi.FullName) 'date file last modified
+                        Dim f1 As New FileInfo(fi.FullName) 'get file length
                         filelength = f1.Length
                         ' This uses a 12-hour clock with AM/PM. The date filter builds its own
                         ' 24-hour strings.
-                        filename = datemod.ToString("yyyy-MM-dd hh:mm:ss tt")
+                        dateString = datemod.ToString("yyyy-MM-dd hh:mm:ss tt")
                         ' The first column is the row number padded to five digits, for example 7
                         ' becomes "00007". The size shows with thousands separators, for example
                         ' 1234567 becomes "1,234,567".
-                        rowdata = New String() {Format(Rows + 1, "00000"), False, dir.DirectoryName, dir.Name, filename, Format(filelength, "##,###,###,##0")}
+                        rowdata = New String() {Format(Rows + 1, "00000"), False, fi.DirectoryName, fi.Name, dateString, Format(filelength, "##,###,###,##0")}
 
                         bCopy = True
                         'date
@@ -353,15 +353,15 @@ Partial Public Class FormMain
             LabelFiles.Text = Format(Rows, "###,###,##0")
             ' This also shows when files were found but all of them are zero bytes long.
             If TotalSize = 0 Then LabelStatus.Text = "No files found"
-            ' dateInc, fullLength and gbLength hold the total in 1000-based KB, MB and GB. For
+            ' kbLength, mbLength and gbLength hold the total in 1000-based KB, MB and GB. For
             ' 2,500,000 bytes they are 2500, 2.5 and 0.0025, so only the MB test matches and the
             ' label reads "2.50 MB".
-            dateInc = TotalSize / (1000)
-            fullLength = TotalSize / (1000 * 1000)
+            kbLength = TotalSize / (1000)
+            mbLength = TotalSize / (1000 * 1000)
             gbLength = TotalSize / (1000 * 1000 * 1000)
             If gbLength >= 1 Then LabelFilesSize.Text = Format(gbLength, "###.00 GB")
-            If fullLength >= 1 And fullLength < 1000 Then LabelFilesSize.Text = Format(fullLength, "###.00 MB")
-            If dateInc >= 1 And dateInc < 1000 Then LabelFilesSize.Text = Format(dateInc, "###.00 KB")
+            If mbLength >= 1 And mbLength < 1000 Then LabelFilesSize.Text = Format(mbLength, "###.00 MB")
+            If kbLength >= 1 And kbLength < 1000 Then LabelFilesSize.Text = Format(kbLength, "###.00 KB")
             ' Each test below overrides the one above. Under 1000 bytes the raw byte count is
             ' shown, for example "740 B".
             If TotalSize < 1000 Then LabelFilesSize.Text = Format(TotalSize, "##0 B")

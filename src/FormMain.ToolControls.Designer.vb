@@ -42,7 +42,7 @@ Partial Class FormMain
     Friend WithEvents ToolStripSeparator17 As ToolStripSeparator
     Friend WithEvents CopyFilenameOnlyToClipboardToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FindFilesToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ButtonTest As Button
+    Friend WithEvents ButtonCountChecked As Button
     Friend WithEvents Label2 As Label
     Friend WithEvents TextBoxNotesFilter As TextBox
     Friend WithEvents CheckBoxNoteFilter As CheckBox

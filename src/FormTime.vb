@@ -28,11 +28,11 @@ Public Class FormTime
         UpdateTotal(C1, C2)
     End Sub
     ' -----------------------------------------------------------------
-    Private Sub NumericUpDown2_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumSecs2.ValueChanged
+    Private Sub NumSecs2_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumSecs2.ValueChanged
         ConvertSecs2()
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumExp2.ValueChanged
+    Private Sub NumExp2_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumExp2.ValueChanged
         ConvertSecs2()
     End Sub
     Private Sub ConvertSecs2()

@@ -208,7 +208,7 @@ Public Class FindTests
         ListThree()
 
         Main().ToolStripButtonSelAll.PerformClick()
-        Main().ButtonTest.PerformClick()
+        Main().ButtonCountChecked.PerformClick()
         Assert.That(Main().LabelStatus.Text, [Is].EqualTo("3 files checked"))
         Main().ToolStripButtonSelAll.PerformClick()
         Assert.That(Checked(), [Is].Empty)

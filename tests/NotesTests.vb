@@ -37,7 +37,7 @@ Public Class NotesTests
         Assert.That(IO.File.ReadAllLines(Path.Combine(notes, first & ".enf")), [Is].EqualTo({"Edited", "note"}))
 
         NoteWindow().ButtonCopy.PerformClick()
-        NoteWindow().ButtonNewButtonNew.PerformClick()
+        NoteWindow().ButtonClear.PerformClick()
         Assert.That(NoteWindow().TextBox1.Text, [Is].Empty)
         NoteWindow().ButtonPaste.PerformClick()
         Assert.That(NoteWindow().TextBox1.Text, [Is].EqualTo("Edited" & vbCrLf & "note"))
