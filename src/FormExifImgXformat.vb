@@ -184,12 +184,12 @@ Public Class FormExifImgXformat
     End Sub
 
     Private Sub ButtonFill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFill.Click
-        Dim i, j, k As Integer
+        Dim i, k As Integer
         Dim teles, guide, mount, camera, filter, lens, expo, proc, loc, ndate As String
         Dim note_expl() As String
         Dim Found As Boolean
         'Fill form from current Exif notes
-        j = 0 : k = 0 : Found = False
+        k = 0 : Found = False
         ' All boxes are unticked first so only fields found in the note end up ticked, and Set
         ' then rebuilds the same lines.
         TextBoxComments.Clear() : CheckBoxComment.Checked = False

@@ -203,7 +203,7 @@ Public Class FormImageP
     Private Sub FormImageP_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
 
         ' Get the new zoom scale factor.
-        _scaleDelta = (Math.Sqrt(CDbl(PictureBox2.Width * PictureBox2.Height))) * 0.0001
+        _scaleDelta = Math.Sqrt(PictureBox2.Width * PictureBox2.Height) * 0.0001
 
         ' imgScale changes in every picture mode, so a later zoom in Center or Normal mode starts
         ' from the accumulated value. If it reaches zero or below, the Bitmap constructor throws

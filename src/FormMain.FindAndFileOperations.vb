@@ -6,29 +6,22 @@ Partial Public Class FormMain
 #Region "Find Files"
     Public Sub ReadFolder(ByVal sDir As String)
         Dim Sdir0 As String
-        Dim Include As Boolean = False
         Dim sFile As String
         Dim SubFolder, FolderFilter As String
         Dim SplitFile() As String
-        Dim ExpoTot As Integer
         Dim gbs As Single
-        Dim i As Integer
         Dim mbs, kbs As Single
         Dim p, lastp As Integer
-        Dim LeftF As String
         Dim Loc As Integer
         Dim FilesF As String
-        Dim FullFile As String
         Dim ModDateTime As Date
         Dim ModDateTimeString As String
-        Dim DoAdd, Include1 As Boolean
+        Dim DoAdd As Boolean
         Dim ModDateS, BegDateS, EndDateS As String
         Dim FileInfo1 As FileInfo
         Dim FileSize As Long
-        Dim RowColorIndexCurrent As Integer
 
         Try
-            RowColorIndexCurrent = RowColorIndex
             ' The folder filter is matched case-insensitively as a substring of the full subfolder
             ' path.
             FolderFilter = UCase(TextBoxFolderFilter.Text)
@@ -179,15 +172,15 @@ myError:
 #Region "File Operations"
     'File Operations
     Private Sub FileOperation()
-        Dim i, SecM, MinM As Integer
+        Dim i, MinM As Integer
         Dim HourM As Integer
         Dim FileType As String
-        Dim doit As String
+        Dim doit As MsgBoxResult
         Dim SecC As Integer
         Dim DoErr As Boolean
         Dim ExpTimeSecs As Integer
         Dim FileCount As Integer
-        Dim CutPaste, PasteFile As String
+        Dim CutPaste As String
         Dim CutFileCount As Integer
 
         FileType = ""
@@ -204,9 +197,8 @@ myError:
             LabelProgP.Visible = True
             LabelExpTime.Visible = False
             If FileOp = 3 Then
-                ' A MsgBox result of 2 is Cancel.
                 doit = MsgBox("Delete selected files to Recycle Bin?", MsgBoxStyle.OkCancel, "Find Files")
-                If doit = 2 Then
+                If doit = MsgBoxResult.Cancel Then
                     LabelStatus.Text = "Delete canceled"
                     Exit Sub
                 End If
@@ -335,10 +327,7 @@ myError:
                                     TIFtoBMP()
                                 End If
                             Case 6 'image to Jpgweb
-                                Dim FileExt As String
-
                                 ImageName = FileBefore ' name of file to convert to jpg web
-                                FileExt = LCase(Mid(ImageName, ImageName.Length - 2, 3))
 
                                 ImageToJpgweb(i)
 
@@ -465,10 +454,8 @@ myError:
 #Region "Explorer Folder"
     ' Explorer folder 
     Private Sub ExploreFolder(ByVal folder As String)
-        Dim myfolder As String
         ' "/e," opens Explorer with the folder tree pane.
-        myfolder = "Explorer /e, " & folder
-        Shell(myfolder, vbNormalFocus)
+        Shell("Explorer /e, " & folder, vbNormalFocus)
     End Sub
 
 #End Region 'Explorer Folder
@@ -642,13 +629,11 @@ myError:
 
     Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
         Dim column As Integer
-        Dim ImageFile1 As String
         Try
             column = DataGridView1.CurrentCell.ColumnIndex
             ' Column 3 is the file name; moving onto it refreshes the image window only when that
             ' window is already open.
             If column = 3 Then
-                ImageFile1 = DataGridView1.CurrentRow.Cells(2).Value & "\" & DataGridView1.CurrentRow.Cells(3).Value
                 If FormImageP.Visible Then
                     ' CellEnter tells the view handler the call came from moving between cells.
                     CellEnter = True
@@ -664,10 +649,8 @@ myError:
     End Sub
 
     Private Sub ViewImageUsingExifImgXToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViewImageUsingExifImgXToolStripMenuItem.Click
-        Dim column As Integer
         Dim ImageFile1, ExifImgXProgram As String
         Try
-            column = DataGridView1.CurrentCell.ColumnIndex
             ImageFile1 = DataGridView1.CurrentRow.Cells(2).Value & "\" & DataGridView1.CurrentRow.Cells(3).Value
             ExifImgXProgram = "C:\Program Files (x86)\Exif_ImgX/Exif_ImgX.exe "
             Process.Start(ExifImgXProgram, ImageFile1)
@@ -678,15 +661,12 @@ myError:
     End Sub
 
     Private Sub ViewImageButton_Click(sender As Object, e As EventArgs) Handles ViewImageButton.Click
-        Dim column As Integer
         Dim ImageFile As String
         Try
             If ToolStripExifImgXMaint.Checked = False Then
-                column = DataGridView1.CurrentCell.ColumnIndex
                 ImageFile = DataGridView1.CurrentRow.Cells(2).Value & "\" & DataGridView1.CurrentRow.Cells(3).Value
             Else
                 ' In Exif_ImgX maintenance mode column 4 is opened as the full path.
-                column = DataGridView1.CurrentCell.ColumnIndex
                 ImageFile = DataGridView1.CurrentRow.Cells(4).Value
             End If
             ' Opens the file with its associated program.

@@ -5,7 +5,6 @@ Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
     Private Sub ViewImageWindowButton_Click(sender As System.Object, e As EventArgs) Handles ViewImageWindowButton.Click
-        Dim ret As Integer
         Dim imageData, RowS, imageDate, imagepath, sizeM, NoteMark As String
         Dim sizeMP As Single
         NoteMark = ""
@@ -29,7 +28,6 @@ Partial Public Class FormMain
             FormImageP.LabelCopy.Visible = False
             FormImageP.LabelMove.Visible = False
 
-            ret = DataGridView1.CurrentCell.ColumnIndex
             ' In notes maintenance the rows come from RecursiveSearch, which puts the full path of
             ' the found image in cell 4. Other rows hold the folder in cell 2 and the name in cell
             ' 3.
@@ -175,8 +173,6 @@ Partial Public Class FormMain
     Private Sub ViewFileUsingExternalProgramToolStripMenuItem_Click(sender As System.Object, e As EventArgs) Handles ViewFileUsingExternalProgramToolStripMenuItem.Click
 
         Try
-            Dim ret As Integer
-            ret = DataGridView1.CurrentCell.ColumnIndex
             Dim imageFile As String = DataGridView1.CurrentRow.Cells(2).Value & "\" & DataGridView1.CurrentRow.Cells(3).Value
             Dim strpath As String = "C:\Program Files\"
             If OpenFileDialog1.InitialDirectory = "" Then OpenFileDialog1.InitialDirectory = strpath
@@ -201,8 +197,6 @@ Partial Public Class FormMain
 
     Private Sub ViewFileUsingToolStripMenuItem_Click(sender As System.Object, e As EventArgs) Handles ViewFileUsingToolStripMenuItem.Click
         Try
-            Dim ret As Integer
-            ret = DataGridView1.CurrentCell.ColumnIndex
             Dim imageFile As String = DataGridView1.CurrentRow.Cells(2).Value & "\" & DataGridView1.CurrentRow.Cells(3).Value
             Clipboard.SetText(imageFile) ' filename of image
             ' LastExtProgram and the enabling of this menu item are both set only after a program
@@ -325,7 +319,6 @@ Partial Public Class FormMain
         ' Exif_ImgX Notes filter is used on notes folder to build list of selected notes .enf files
 
 
-        Dim blnCancel As Boolean = False
         If NotesFolder = "" Then
             LabelStatus.Text = "No Exif_ImgX Notes folder set"
             Exit Sub
@@ -358,9 +351,8 @@ Partial Public Class FormMain
             For Each fi In aryFi
                 If StopFileOp = True Then Exit For
                 Dim FileDate As DateTime = File.GetLastWriteTime(fi.FullName)
-                Dim finfo As New FileInfo(fi.FullName)
                 ' Get file size
-                Dim sizelong As Long = finfo.Length
+                Dim sizelong As Long = fi.Length
                 'get file date
                 dateString = FileDate.ToString("yyyy-MM-dd hh:mm:ss tt")
 
@@ -441,7 +433,6 @@ Partial Public Class FormMain
     Private Sub BuildExifImgXNotesFilenamesAll()
         ' builds list of Exif_ImgX Notes filenames
 
-        Dim blnCancel As Boolean = False
         If NotesFolder = "" Then
             LabelStatus.Text = "No Exif_ImgX Notes folder set"
             Exit Sub
@@ -467,9 +458,8 @@ Partial Public Class FormMain
             For Each fi In aryFi
                 If StopFileOp = True Then Exit For
                 Dim FileDate As DateTime = File.GetLastWriteTime(fi.FullName)
-                Dim finfo As New FileInfo(fi.FullName)
                 ' Get file size
-                Dim sizelong As Long = finfo.Length
+                Dim sizelong As Long = fi.Length
                 'get file date
                 dateString = FileDate.ToString("yyyy-MM-dd hh:mm:ss tt")
 
@@ -556,7 +546,6 @@ Partial Public Class FormMain
     End Sub
     Private Sub ReadFolderClean(sdir As String)
         ' search folder for all matching notes filenames
-        Dim blnCancel As Boolean = False
         ProgressBar1.Visible = False
         LabelProgP.Visible = False
         TotalSize = 0
@@ -572,22 +561,14 @@ Partial Public Class FormMain
         ButtonStop.Visible = True
         ButtonStop.Focus()
 
-        Dim rowcolor As Integer
-
-        Dim searchfolder, filenamefilter() As String
         Dim I As Integer
         Dim imagefile As String
         Dim Totcount As Integer
 
 
         Try
-            rowcolor = RowColorIndex
-            searchfolder = UCase(TextBoxFolderFilter.Text)
-            filenamefilter = Split(TextBoxFileFilter.Text, ";")
-
             ' if NoteF is not found, NotFound = True
             'loop through files for each NoteF
-            I = 0
             Totcount = NoteImageFileLast
 
 

@@ -488,7 +488,6 @@ Partial Public Class FormMain
         'If not pasting cut files back to the source folder
         Dim i As Integer
         Dim PasteFrom As String
-        Dim PasteTo As String
         ' Pasting cut files into their own folder would copy each file onto itself and then
         ' recycle it, so the folder they were cut from is refused.
         If CutPasteInput <> TextBoxFiles.Text Then
@@ -498,7 +497,6 @@ Partial Public Class FormMain
                 ' overwritten.
                 For i = 1 To NumCutFiles
                     PasteFrom = TextBoxFiles.Text & "\" & PasteFiles(i)
-                    PasteTo = CopyFiles(i) & vbCrLf & PasteFrom
                     My.Computer.FileSystem.CopyFile(CopyFiles(i), PasteFrom, True)
                 Next
                 LabelStatus.Text = "Paste " & NumCutFiles & " files"

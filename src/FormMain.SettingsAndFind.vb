@@ -87,7 +87,7 @@ Partial Public Class FormMain
         ' characters removed.
         Dim args As String = Command()
         If args <> "" Then
-            If Mid(args, 1, 1) = Chr(34) Then
+            If Mid(args, 1, 1) = ControlChars.Quote Then
                 args = Mid(args, 2, Len(args) - 2)
             End If
             ' The argument is treated as a file path, and the folder that contains it becomes
@@ -315,8 +315,7 @@ Partial Public Class FormMain
                         ' first file because the flag stays set.
                         If StopFileOp Then Exit For
                         datemod = System.IO.File.GetLastWriteTime(fi.FullName) 'date file last modified
-                        Dim f1 As New FileInfo(fi.FullName) 'get file length
-                        filelength = f1.Length
+                        filelength = fi.Length 'get file length
                         ' This uses a 12-hour clock with AM/PM. The date filter builds its own
                         ' 24-hour strings.
                         dateString = datemod.ToString("yyyy-MM-dd hh:mm:ss tt")

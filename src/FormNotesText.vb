@@ -31,7 +31,6 @@ Public Class FormNotesText
             tmpPnt.X = Me.Location.X + (e.X - MouseDownX)
             tmpPnt.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = tmpPnt
-            tmpPnt = Nothing
         End If
     End Sub
 

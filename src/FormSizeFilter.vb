@@ -25,14 +25,14 @@ Public Class FormSizeFilter
         If TextBoxMinSize.Text.Length > 0 And FormLoading = False Then
             FormMain.SizeMin = TextBoxMinSize.Text
             ' The mask allows up to 11 digits. For example, 1234567 shows as "1,234,567 Min.".
-            FormMain.LabelSizeMin.Text = CStr(Format(FormMain.SizeMin, "##,###,###,##0")) & " Min."
+            FormMain.LabelSizeMin.Text = Format(FormMain.SizeMin, "##,###,###,##0") & " Min."
         End If
     End Sub
 
     Private Sub TextBoxMaxSize_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxMaxSize.TextChanged
         If TextBoxMaxSize.Text.Length > 0 And FormLoading = False Then
             FormMain.SizeMax = TextBoxMaxSize.Text
-            FormMain.LabelSizeMax.Text = CStr(Format(FormMain.SizeMax, "##,###,###,##0")) & " Max."
+            FormMain.LabelSizeMax.Text = Format(FormMain.SizeMax, "##,###,###,##0") & " Max."
         End If
 
     End Sub
