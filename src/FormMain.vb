@@ -80,9 +80,6 @@ Partial Public Class FormMain
     Public FolderInMaxI As Integer = -1
     Public BegDate As Date
     Public EndDate As Date
-    ''' <summary>
-    ''' Long is 64 bits in .NET, so size limits above 2 GB fit without overflow.
-    ''' </summary>
     Public SizeMin As Long
     Public SizeMax As Long
     Private Selected As Integer = 0
@@ -100,15 +97,8 @@ Partial Public Class FormMain
     ''' </summary>
     Private RowColor(2) As Color
     Private MaxRowColors As Integer = 1
-    ''' <summary>
-    ''' Seven slots, indices 0 to 6.
-    ''' </summary>
     Private rowdata(6) As String
     Private CellEnter As Boolean = False
-    ''' <summary>
-    ''' 50000 is the upper bound, giving 50001 slots from 0 to 50000; an index past that throws
-    ''' IndexOutOfRangeException rather than growing the array.
-    ''' </summary>
     Private NoteImageFiles(50000) As String
     Private NoteImageFileLast As Integer
     Private NotFound As Boolean = True
@@ -119,19 +109,11 @@ Partial Public Class FormMain
     Public NotesFrm As Boolean
     'Copy and Move functionality
     Private CopyFiles(50000) As String
-    ''' <summary>
-    ''' Has the same 50001-slot limit as CopyFiles, so the two lists can be filled index for index
-    ''' without one running out first.
-    ''' </summary>
     Private PasteFiles(50000) As String
     Private CutFiles As Boolean = False
     Private NumCutFiles As Integer
     Private CutPasteInput As String
 
-    ''' <summary>
-    ''' The control fields above are declared without New and stay Nothing until InitializeComponent
-    ''' creates them, so nothing may use them before this call returns.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -139,12 +121,7 @@ Partial Public Class FormMain
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally makes MyBase.Dispose run even if disposing a component throws, so the form's
-        ' own resources are still released.
         Try
-            ' The component container is only touched when disposing is True, meaning an explicit
-            ' Dispose call rather than finalization; it is Nothing when the form owns no
-            ' container-held components.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
