@@ -38,7 +38,6 @@ Public Class FormImageP
     ''' </summary>
     Dim imgScale As Single = 1.0F
 
-    Dim NotesS As Boolean = False
     Dim FormFull As Boolean = False
 
     'FormFull
